@@ -13,12 +13,8 @@ Public Class Form1
         System.Windows.Forms.Application.Run(New Form1)
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause, not the method name, ties this to btnWarm.Click, so renaming the method
-    ''' keeps the wiring.
-    ''' </summary>
-    Private Sub btnDisplay_Click(ByVal sender As System.Object, _
-                                 ByVal e As System.EventArgs) Handles btnWarm.Click
+    Private Sub btnWarm_Click(ByVal sender As System.Object, _
+                              ByVal e As System.EventArgs) Handles btnWarm.Click
 
         lblGreet.BackColor = Color.Pink
         btnWarm.BackColor = Color.Pink
